@@ -82,7 +82,7 @@ Partial Public Class NumericDataEntryForm
         CollectEntries()
         SaveReport()
 
-        MyServices.Forms.ExerciseFileBuilder.ShowDialog()
+        MyServices.Forms.ResultForm.ShowDialog()
         SaveButton.Text = StringTable.ReadString(4048)
         ' Any value other than the expected one ends the whole application, not just this form.
         If AppConfig.ReservedTextFive <> StringTable.ReadString(3533) Then
@@ -242,12 +242,12 @@ Partial Public Class NumericDataEntryForm
     End Sub
 
     ''' <summary>
-    ''' Closes this form first, then shows the main menu as a child of ScreenManagerMDIForm at left
+    ''' Closes this form first, then shows the main menu as a child of DataEntryDesboardForm at left
     ''' 0, top 50.
     ''' </summary>
-    Private Sub ReturnToMenu(ByVal sender As Object, ByVal e As System.EventArgs) Handles c4f14974056882f027f8f4546f7edf532.Click
+    Private Sub ReturnToMenu(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitButton.Click
         Me.Close()
-        MyServices.Forms.MainMenuForm.MdiParent = MyServices.Forms.ScreenManagerMDIForm
+        MyServices.Forms.MainMenuForm.MdiParent = MyServices.Forms.DataEntryDesboardForm
         MyServices.Forms.MainMenuForm.Show()
         MyServices.Forms.MainMenuForm.Left = 0
         MyServices.Forms.MainMenuForm.Top = 50
