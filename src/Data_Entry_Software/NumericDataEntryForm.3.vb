@@ -30,6 +30,13 @@ Partial Public Class NumericDataEntryForm
 
     End Sub
 
+    Private Sub OnResetClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetButton.Click
+
+        ClearAllTextBoxes()
+        AnswerBox1.Focus()
+
+    End Sub
+
     ''' <summary>
     ''' Gives each of ExerciseLabel1 to ExerciseLabel25 a new code such as "12345678P42", replacing
     ''' any earlier text.
