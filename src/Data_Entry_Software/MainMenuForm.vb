@@ -1,0 +1,15 @@
+Namespace Data_Entry_Software
+Public Class MainMenuForm
+
+    Private Sub NumericDataEntryButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericDataEntryButton.Click
+        MyServices.Forms.NumericDataEntryForm.MdiParent = MyServices.Forms.DataEntryDesboardForm
+        MyServices.Forms.NumericDataEntryForm.Show()
+        Me.Close()
+    End Sub
+
+    Private Sub AlphaDataEntryButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlphaDataEntryButton.Click
+        MyServices.Forms.AlphaDataEntryForm.ShowDialog()
+    End Sub
+
+End Class
+End Namespace
