@@ -26,8 +26,9 @@ Public Class NumericDataEntryFormTests
     ' Types each shown code into its box, then what the test asks for into the first boxes.
     Private Sub TypeRecord(ByVal ParamArray firstBoxes() As String)
         Dim shown As String() = Codes()
+        Dim answerBoxes As TextBox() = Boxes()
         For n As Integer = 0 To 24
-            Boxes()(n).Text = If(n < firstBoxes.Length, firstBoxes(n), shown(n))
+            answerBoxes(n).Text = If(n < firstBoxes.Length, firstBoxes(n), shown(n))
         Next
     End Sub
 
