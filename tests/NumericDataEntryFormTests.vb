@@ -135,6 +135,7 @@ Public Class NumericDataEntryFormTests
         Assert.Equal(10, Regex.Matches(report, "<<B>>#\d+ ").Count)
         Assert.Contains("#1 (ok:" & first(0) & ")(ok:" & first(0) & ") ", report)
         Assert.Contains("#6 (ok:" & second(0) & ")(ok:" & second(0) & ") (ok:" & second(1) & ")(bad:999) (ok:" & second(2) & ")(blank) ", report)
+        Assert.EndsWith("<<E>>" & vbLf & vbLf & "end of report" & vbLf & Environment.NewLine, report)
         Assert.Equal({"ResultForm:ResultForm"}, Dialogs)
         Assert.Equal("made-up saved", _form.SaveButton.Text)
         Assert.False(_form.IsDisposed)

@@ -132,7 +132,7 @@ Partial Public Class NumericDataEntryForm
         ' The length includes the end marker, so the copied block ends with it.
         Dim ExerciseTemplateLength As Integer = (ExerciseTemplateEndIndex - ExerciseTemplateBeginIndex) + StringTable.ReadString(4462).Length
         Dim ExerciseTemplate As String = AllExerciseHTMLFile.Substring(ExerciseTemplateBeginIndex, ExerciseTemplateLength)
-        AllExerciseHTMLFile = AllExerciseHTMLFile.Remove(ExerciseTemplateBeginIndex, ExerciseTemplateLength + StringTable.ReadString(4462).Length)
+        AllExerciseHTMLFile = AllExerciseHTMLFile.Remove(ExerciseTemplateBeginIndex, ExerciseTemplateLength)
 
         OneExercise = ""
 
