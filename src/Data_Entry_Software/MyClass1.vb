@@ -8,7 +8,7 @@ Public Class MyClass1
         Dim l_sfilepath As String = Application.StartupPath & "\Config.DAT"
 
         If File.Exists(l_sfilepath) Then
-            Dim sr As StreamReader = File.OpenText(l_sfilepath)
+            Using sr As StreamReader = File.OpenText(l_sfilepath)
             'reading config file by connecting it to the streamreader named sr
             AppConfig.ConfigTextOne = sr.ReadLine.ToUpper
             AppConfig.ConfigTextTwo = sr.ReadLine.ToUpper
@@ -25,7 +25,7 @@ Public Class MyClass1
             AppConfig.IntSettingThree = CInt(sr.ReadLine.ToUpper)
             AppConfig.IntSettingFour = CInt(sr.ReadLine.ToUpper)
             sr.Close()
-            sr.Dispose()
+            End Using
         Else
             MsgBox("Configuration File Not Found !!", MsgBoxStyle.Critical, "Error")
         End If
