@@ -17,10 +17,10 @@ Public Class DataEntryDesboardForm
         Dim objMyClass1 As New MyClass1
         objMyClass1.ReadSettingFromFile()
 
-        MyServices.Forms.MainMenuForm.MdiParent = Me
-        MyServices.Forms.MainMenuForm.Show()
-        MyServices.Forms.MainMenuForm.Left = 0
-        MyServices.Forms.MainMenuForm.Top = 50
+        My.Forms.MainMenuForm.MdiParent = Me
+        My.Forms.MainMenuForm.Show()
+        My.Forms.MainMenuForm.Left = 0
+        My.Forms.MainMenuForm.Top = 50
     End Sub
 
 End Class

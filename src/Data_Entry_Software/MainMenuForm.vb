@@ -2,13 +2,13 @@ Namespace Data_Entry_Software
 Public Class MainMenuForm
 
     Private Sub NumericDataEntryButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericDataEntryButton.Click
-        MyServices.Forms.NumericDataEntryForm.MdiParent = MyServices.Forms.DataEntryDesboardForm
-        MyServices.Forms.NumericDataEntryForm.Show()
+        My.Forms.NumericDataEntryForm.MdiParent = My.Forms.DataEntryDesboardForm
+        My.Forms.NumericDataEntryForm.Show()
         Me.Close()
     End Sub
 
     Private Sub AlphaDataEntryButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlphaDataEntryButton.Click
-        MyServices.Forms.AlphaDataEntryForm.ShowDialog()
+        My.Forms.AlphaDataEntryForm.ShowDialog()
     End Sub
 
 End Class

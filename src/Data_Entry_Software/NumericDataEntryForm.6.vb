@@ -82,7 +82,7 @@ Partial Public Class NumericDataEntryForm
         CollectEntries()
         SaveReport()
 
-        MyServices.Forms.ResultForm.ShowDialog()
+        My.Forms.ResultForm.ShowDialog()
         SaveButton.Text = StringTable.ReadString(4048)
         ' Any value other than the expected one ends the whole application, not just this form.
         If AppConfig.ReservedTextFive <> StringTable.ReadString(3533) Then
@@ -247,10 +247,10 @@ Partial Public Class NumericDataEntryForm
     ''' </summary>
     Private Sub ReturnToMenu(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitButton.Click
         Me.Close()
-        MyServices.Forms.MainMenuForm.MdiParent = MyServices.Forms.DataEntryDesboardForm
-        MyServices.Forms.MainMenuForm.Show()
-        MyServices.Forms.MainMenuForm.Left = 0
-        MyServices.Forms.MainMenuForm.Top = 50
+        My.Forms.MainMenuForm.MdiParent = My.Forms.DataEntryDesboardForm
+        My.Forms.MainMenuForm.Show()
+        My.Forms.MainMenuForm.Left = 0
+        My.Forms.MainMenuForm.Top = 50
     End Sub
 
 End Class

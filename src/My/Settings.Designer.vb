@@ -20,7 +20,7 @@ Namespace My
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
         Private Shared Sub AutoSaveSettings(ByVal sender As Global.System.Object, ByVal e As Global.System.EventArgs)
             If My.Application.SaveMySettingsOnExit Then
-                Global.AppShell.SettingsAccessor.Settings.Save()
+                My.Settings.Save()
             End If
         End Sub
 #End If
@@ -45,11 +45,11 @@ Namespace My
     End Class
 End Namespace
 
-Namespace AppShell
+Namespace My
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(), _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
-    Friend Module SettingsAccessor
+    Friend Module MySettingsProperty
 
         <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")> _
         Friend ReadOnly Property Settings() As Global.My.MySettings
