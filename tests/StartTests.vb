@@ -61,7 +61,7 @@ Public Class StartTests
     <Fact>
     Public Sub SettingsAreReadFromConfigFile()
         File.WriteAllLines(Beside("Config.DAT"), {"one", "Two", "three", "four", "five", "six", "seven", "eight", "nine", "ten", "11", "12", "13", "14"})
-        Dim settings As New MyClass1
+        Dim settings As New ConfigFileReader
         settings.ReadSettingFromFile()
         Assert.Equal({"ONE", "TWO", "THREE", "FOUR", "FIVE", "SIX", "SEVEN", "EIGHT", "NINE", "TEN"},
                      {AppConfig.ConfigTextOne, AppConfig.ConfigTextTwo, AppConfig.ConfigTextThree, AppConfig.ConfigTextFour, AppConfig.ConfigTextFive,

@@ -14,8 +14,8 @@ Public Class DataEntryDesboardForm
             Return
         End If
 
-        Dim objMyClass1 As New MyClass1
-        objMyClass1.ReadSettingFromFile()
+        Dim objConfigFileReader As New ConfigFileReader
+        objConfigFileReader.ReadSettingFromFile()
 
         My.Forms.MainMenuForm.MdiParent = Me
         My.Forms.MainMenuForm.Show()

@@ -1,7 +1,7 @@
 Imports System.IO
 Imports AppShell
 Namespace Data_Entry_Software
-Public Class MyClass1
+Public Class ConfigFileReader
 
     Public Function ReadSettingFromFile()
 
