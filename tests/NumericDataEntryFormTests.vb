@@ -65,7 +65,7 @@ Public Class NumericDataEntryFormTests
         Assert.True(_form.ExerciseLabel5.Font.Bold)
         Assert.Equal(Color.Black, _form.ExerciseLabel4.ForeColor)
         Assert.False(_form.ExerciseLabel4.Font.Bold)
-        Assert.Equal(_form.ExerciseLabel5.Text, _form.FieldLabel26.Text)
+        Assert.Equal(_form.ExerciseLabel5.Text, _form.CurrentCodeLabel.Text)
     End Sub
 
     <Fact>

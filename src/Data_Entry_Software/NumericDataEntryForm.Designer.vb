@@ -57,8 +57,8 @@ Partial Class NumericDataEntryForm
         Me.AnswerBox24 = New System.Windows.Forms.TextBox
         Me.ExerciseLabel25 = New System.Windows.Forms.Label
         Me.AnswerBox25 = New System.Windows.Forms.TextBox
-        Me.FieldLabel26 = New System.Windows.Forms.Label
-        Me.FieldLabel27 = New System.Windows.Forms.Label
+        Me.CurrentCodeLabel = New System.Windows.Forms.Label
+        Me.CurrentCodeTitleLabel = New System.Windows.Forms.Label
         Me.CaptionLabel = New System.Windows.Forms.Label
         Me.NoteLabel = New System.Windows.Forms.Label
         Me.FillButton = New System.Windows.Forms.Button
@@ -77,19 +77,19 @@ Partial Class NumericDataEntryForm
         Me.CaptionLabel.Size = New System.Drawing.Size(400, 25)
         Me.CaptionLabel.Text = "Numeric Data Entry"
         '
-        'FieldLabel27
+        'CurrentCodeTitleLabel
         '
-        Me.FieldLabel27.Location = New System.Drawing.Point(12, 45)
-        Me.FieldLabel27.Name = "FieldLabel27"
-        Me.FieldLabel27.Size = New System.Drawing.Size(120, 23)
-        Me.FieldLabel27.Text = "Current code:"
+        Me.CurrentCodeTitleLabel.Location = New System.Drawing.Point(12, 45)
+        Me.CurrentCodeTitleLabel.Name = "CurrentCodeTitleLabel"
+        Me.CurrentCodeTitleLabel.Size = New System.Drawing.Size(120, 23)
+        Me.CurrentCodeTitleLabel.Text = "Current code:"
         '
-        'FieldLabel26
+        'CurrentCodeLabel
         '
-        Me.FieldLabel26.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FieldLabel26.Location = New System.Drawing.Point(140, 45)
-        Me.FieldLabel26.Name = "FieldLabel26"
-        Me.FieldLabel26.Size = New System.Drawing.Size(200, 23)
+        Me.CurrentCodeLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CurrentCodeLabel.Location = New System.Drawing.Point(140, 45)
+        Me.CurrentCodeLabel.Name = "CurrentCodeLabel"
+        Me.CurrentCodeLabel.Size = New System.Drawing.Size(200, 23)
         '
         'ExerciseLabel1
         '
@@ -523,8 +523,8 @@ Partial Class NumericDataEntryForm
         Me.Controls.Add(Me.ExerciseLabel2)
         Me.Controls.Add(Me.AnswerBox1)
         Me.Controls.Add(Me.ExerciseLabel1)
-        Me.Controls.Add(Me.FieldLabel26)
-        Me.Controls.Add(Me.FieldLabel27)
+        Me.Controls.Add(Me.CurrentCodeLabel)
+        Me.Controls.Add(Me.CurrentCodeTitleLabel)
         Me.Controls.Add(Me.CaptionLabel)
         Me.Name = "NumericDataEntryForm"
         Me.Text = "Numeric Data Entry Program"

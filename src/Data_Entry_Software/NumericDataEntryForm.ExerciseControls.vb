@@ -39,15 +39,14 @@ Partial Public Class NumericDataEntryForm
     Friend WithEvents ExerciseLabel24 As System.Windows.Forms.Label
     Friend WithEvents ExerciseLabel25 As System.Windows.Forms.Label
     ''' <summary>
-    ''' These two continue the label numbering after the 25 exercise labels but are declared apart
-    ''' from them.
+    ''' The code of the box that has focus, and its title.
     ''' </summary>
-    Friend WithEvents FieldLabel26 As System.Windows.Forms.Label
-    Friend WithEvents FieldLabel27 As System.Windows.Forms.Label
+    Friend WithEvents CurrentCodeLabel As System.Windows.Forms.Label
+    Friend WithEvents CurrentCodeTitleLabel As System.Windows.Forms.Label
 
     ''' <summary>
-    ''' There are 11 answer boxes for 25 exercise labels, so the number suffixes do not pair
-    ''' one-to-one between boxes and labels.
+    ''' One answer box for each exercise label, paired by number; boxes 12 to 25 are declared in
+    ''' NumericDataEntryForm.FillAndReset.vb.
     ''' </summary>
     Friend WithEvents AnswerBox1 As System.Windows.Forms.TextBox
     Friend WithEvents AnswerBox2 As System.Windows.Forms.TextBox

@@ -76,7 +76,7 @@ Partial Public Class NumericDataEntryForm
     ''' Runs on every Save click. The report is written before the next dialog opens, and ShowDialog
     ''' blocks, so the button text change and the check below run only after that dialog closes.
     ''' </summary>
-    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As EventArgs) Handles SaveButton.Click
+    Private Sub OnSaveClick(ByVal sender As Object, ByVal e As EventArgs) Handles SaveButton.Click
         AppConfig.IntSettingThree = 4
 
         CollectEntries()
@@ -155,7 +155,7 @@ Partial Public Class NumericDataEntryForm
             Dim C As String = ExerciseData(((CurrentIteration - 1) * 5) + 4)
             Dim D As String = ExerciseData(((CurrentIteration - 1) * 5) + 5)
 
-            Dim TypedLasName As String = TypedData(((CurrentIteration - 1) * 5) + 1)
+            Dim TypedLastName As String = TypedData(((CurrentIteration - 1) * 5) + 1)
             Dim TypedA As String = TypedData(((CurrentIteration - 1) * 5) + 2)
             Dim TypedB As String = TypedData(((CurrentIteration - 1) * 5) + 3)
             Dim TypedC As String = TypedData(((CurrentIteration - 1) * 5) + 4)
@@ -163,12 +163,12 @@ Partial Public Class NumericDataEntryForm
 
             ' Entries were trimmed when collected, so a box holding only spaces also counts as
             ' blank and is replaced by the blank text instead of being compared.
-            If TypedLasName.Trim.Length() = 0 Then
-                TypedLasName = StringTable.ReadString(4518)
-            ElseIf LastName = TypedLasName Then
-                TypedLasName = StringTable.ReadString(4531) & TypedLasName & StringTable.ReadString(4608)
+            If TypedLastName.Trim.Length() = 0 Then
+                TypedLastName = StringTable.ReadString(4518)
+            ElseIf LastName = TypedLastName Then
+                TypedLastName = StringTable.ReadString(4531) & TypedLastName & StringTable.ReadString(4608)
             Else
-                TypedLasName = StringTable.ReadString(4623) & TypedLasName & StringTable.ReadString(4738)
+                TypedLastName = StringTable.ReadString(4623) & TypedLastName & StringTable.ReadString(4738)
             End If
             If TypedA.Trim.Length() = 0 Then
                 TypedA = StringTable.ReadString(4518)
@@ -213,7 +213,7 @@ Partial Public Class NumericDataEntryForm
             ExerciseHTMLFile = ExerciseHTMLFile.Replace(StringTable.ReadString(4854), C)
             ExerciseHTMLFile = ExerciseHTMLFile.Replace(StringTable.ReadString(4885), D)
 
-            ExerciseHTMLFile = ExerciseHTMLFile.Replace(StringTable.ReadString(4978), TypedLasName)
+            ExerciseHTMLFile = ExerciseHTMLFile.Replace(StringTable.ReadString(4978), TypedLastName)
             ExerciseHTMLFile = ExerciseHTMLFile.Replace(StringTable.ReadString(5003), TypedA)
             ExerciseHTMLFile = ExerciseHTMLFile.Replace(StringTable.ReadString(5028), TypedB)
             ExerciseHTMLFile = ExerciseHTMLFile.Replace(StringTable.ReadString(5053), TypedC)
