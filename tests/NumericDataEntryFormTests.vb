@@ -131,7 +131,7 @@ Public Class NumericDataEntryFormTests
         _form.SaveButton.PerformClick()
 
         Dim report As String = SavedReport()
-        Assert.Equal(report, AppConfig.ReservedTextFour & Environment.NewLine)
+        Assert.Equal(report, AppConfig.DataEntryReport & Environment.NewLine)
         Assert.Equal(10, Regex.Matches(report, "<<B>>#\d+ ").Count)
         Assert.Contains("#1 (ok:" & first(0) & ")(ok:" & first(0) & ") ", report)
         Assert.Contains("#6 (ok:" & second(0) & ")(ok:" & second(0) & ") (ok:" & second(1) & ")(bad:999) (ok:" & second(2) & ")(blank) ", report)

@@ -10,7 +10,7 @@ Public Class ResultFormTests
     <InlineData(3, True, True, True, "Hindi Test Result")>
     <InlineData(4, True, False, False, "Candidate Info")>
     Public Sub ButtonsFollowTheResultShown(ByVal shown As Integer, ByVal firstEnabled As Boolean, ByVal secondEnabled As Boolean, ByVal secondVisible As Boolean, ByVal firstText As String)
-        AppConfig.IntSettingThree = shown
+        AppConfig.ResultView = shown
         Dim result As New ResultForm
         result.Show()
 

@@ -66,7 +66,7 @@ Public Class StartTests
         Assert.Equal({"ONE", "TWO", "THREE", "FOUR", "FIVE", "SIX", "SEVEN", "EIGHT", "NINE", "TEN"},
                      {AppConfig.ConfigTextOne, AppConfig.ConfigTextTwo, AppConfig.ConfigTextThree, AppConfig.ConfigTextFour, AppConfig.ConfigTextFive,
                       AppConfig.ConfigTextSix, AppConfig.ConfigTextSeven, AppConfig.ConfigTextEight, AppConfig.ConfigTextNine, AppConfig.ConfigTextTen})
-        Assert.Equal({11, 12, 13, 14}, {AppConfig.IntSettingOne, AppConfig.IntSettingTwo, AppConfig.IntSettingThree, AppConfig.IntSettingFour})
+        Assert.Equal({11, 12, 13, 14}, {AppConfig.IntSettingOne, AppConfig.IntSettingTwo, AppConfig.ResultView, AppConfig.IntSettingFour})
         Assert.Empty(Dialogs)
 
         File.Delete(Beside("Config.DAT"))

@@ -3,13 +3,13 @@ Module AppConfig
 
     Public IntSettingOne As Integer
     Public IntSettingTwo As Integer
-    Public IntSettingThree As Integer
+    Public ResultView As Integer
     Public IntSettingFour As Integer
 
     Public ReservedTextOne As String
-    Public ReservedTextTwo As String
-    Public ReservedTextThree As String
-    Public ReservedTextFour As String
+    Public HindiTestResult As String
+    Public EnglishTestResult As String
+    Public DataEntryReport As String
     Public ReservedTextFive As String = ""
     Public ConfigTextOne As String = ""
     Public ReservedTextSix As String = ""

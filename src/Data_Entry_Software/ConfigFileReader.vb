@@ -22,7 +22,7 @@ Public Class ConfigFileReader
             AppConfig.ConfigTextTen = sr.ReadLine.ToUpper()
             AppConfig.IntSettingOne = CInt(sr.ReadLine.ToUpper)
             AppConfig.IntSettingTwo = CInt(sr.ReadLine.ToUpper)
-            AppConfig.IntSettingThree = CInt(sr.ReadLine.ToUpper)
+            AppConfig.ResultView = CInt(sr.ReadLine.ToUpper)
             AppConfig.IntSettingFour = CInt(sr.ReadLine.ToUpper)
             sr.Close()
             End Using

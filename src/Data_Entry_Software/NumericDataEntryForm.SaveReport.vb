@@ -77,7 +77,7 @@ Partial Public Class NumericDataEntryForm
     ''' blocks, so the button text change and the check below run only after that dialog closes.
     ''' </summary>
     Private Sub OnSaveClick(ByVal sender As Object, ByVal e As EventArgs) Handles SaveButton.Click
-        AppConfig.IntSettingThree = 4
+        AppConfig.ResultView = 4
 
         CollectEntries()
         SaveReport()
@@ -238,7 +238,7 @@ Partial Public Class NumericDataEntryForm
         txtWriter.WriteLine(AllExerciseHTMLFile)
         txtWriter.Close()
         ' Holds the same report text that was just written to disk.
-        AppConfig.ReservedTextFour = AllExerciseHTMLFile
+        AppConfig.DataEntryReport = AllExerciseHTMLFile
     End Sub
 
     ''' <summary>
